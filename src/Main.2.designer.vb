@@ -1,0 +1,54 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Timer_TextBox_A As System.Windows.Forms.TextBox
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripUSB As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TimerFTDI As System.Windows.Forms.Timer
+    Friend WithEvents BackgroundWorkerFTDI As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ButtonStart As System.Windows.Forms.Button
+    Friend WithEvents ButtonStop As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents CheckLoop As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonReset As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents ButtClearList As System.Windows.Forms.Button
+    Friend WithEvents ButtRecordTime As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextShowNow As System.Windows.Forms.TextBox
+    Friend WithEvents ButShow As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TimersGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioTimer4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioTimer3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioTimer2 As System.Windows.Forms.RadioButton
+    Friend WithEvents TimerValue As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ChangeTimer1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeTimer2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButResetTimer4 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer3 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer2 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer1 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer4 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer3 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer2 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer1 As System.Windows.Forms.Button
+    Friend WithEvents ButSet4 As System.Windows.Forms.Button
+    Friend WithEvents ButSet3 As System.Windows.Forms.Button
+    Friend WithEvents ButSet2 As System.Windows.Forms.Button
+    Friend WithEvents ButSet1 As System.Windows.Forms.Button
+    Friend WithEvents ComboUP4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ButScoreboard As System.Windows.Forms.Button
+    Public WithEvents RadioTimer5 As System.Windows.Forms.RadioButton
+End Class

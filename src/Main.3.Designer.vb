@@ -1,0 +1,53 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents RadioTimer1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ScoreBoardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TennisScoreBoardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LEDMatrixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckOnlyHours As System.Windows.Forms.CheckBox
+    Friend WithEvents ButSet10 As System.Windows.Forms.Button
+    Friend WithEvents ButSet9 As System.Windows.Forms.Button
+    Friend WithEvents ButSet8 As System.Windows.Forms.Button
+    Friend WithEvents ButSet7 As System.Windows.Forms.Button
+    Friend WithEvents ButSet6 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer10 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer9 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer8 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer7 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer6 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer10 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer9 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer8 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer7 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer6 As System.Windows.Forms.Button
+    Friend WithEvents ComboUP10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP6 As System.Windows.Forms.ComboBox
+    Public WithEvents RadioTimer10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioTimer9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioTimer8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioTimer7 As System.Windows.Forms.RadioButton
+    Public WithEvents RadioTimer6 As System.Windows.Forms.RadioButton
+    Friend WithEvents ButSet5 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer5 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer5 As System.Windows.Forms.Button
+    Friend WithEvents ComboUP5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents FootballToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GasPricesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BasketballMatrixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents Timer2 As System.Windows.Forms.Timer
+End Class
