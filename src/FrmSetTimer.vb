@@ -10,18 +10,7 @@ Public Class FrmSetTimer
         Me.Location = New Point((Main.Location.X) + 50, Main.Location.Y)
 
         Dim tempspan As TimeSpan
-        ' Only timers 1 to 4 read their elapsed time here, so for 5 to 10 the picker shows the
-        ' stored offset alone.
-        Select Case OffsetSetIndex
-            Case 1
-                tempspan = Main.Stopwatch1.Elapsed
-            Case 2
-                tempspan = Main.Stopwatch2.Elapsed
-            Case 3
-                tempspan = Main.Stopwatch3.Elapsed
-            Case 4
-                tempspan = Main.Stopwatch4.Elapsed
-        End Select
+        tempspan = Main.Watch(OffsetSetIndex).Elapsed
         If ScoreBoardOn And FrmSettings.RadioDown.Checked Then
             If Not (offset_On) Then
                 ' Only the minutes of the saved start time are used, so the default 00:20:00 gives

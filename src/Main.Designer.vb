@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Main
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1210,5 +1226,104 @@ Partial Class Main
         Me.PerformLayout()
 
     End Sub
-
+    Friend WithEvents Timer_TextBox_A As System.Windows.Forms.TextBox
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripUSB As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TimerFTDI As System.Windows.Forms.Timer
+    Friend WithEvents BackgroundWorkerFTDI As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ButtonStart As System.Windows.Forms.Button
+    Friend WithEvents ButtonStop As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents CheckLoop As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonReset As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents ButtClearList As System.Windows.Forms.Button
+    Friend WithEvents ButtRecordTime As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextShowNow As System.Windows.Forms.TextBox
+    Friend WithEvents ButShow As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TimersGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioTimer4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioTimer3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioTimer2 As System.Windows.Forms.RadioButton
+    Friend WithEvents TimerValue As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ChangeTimer1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ChangeTimer2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButResetTimer4 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer3 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer2 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer1 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer4 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer3 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer2 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer1 As System.Windows.Forms.Button
+    Friend WithEvents ButSet4 As System.Windows.Forms.Button
+    Friend WithEvents ButSet3 As System.Windows.Forms.Button
+    Friend WithEvents ButSet2 As System.Windows.Forms.Button
+    Friend WithEvents ButSet1 As System.Windows.Forms.Button
+    Friend WithEvents ComboUP4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP2 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ButScoreboard As System.Windows.Forms.Button
+    Public WithEvents RadioTimer5 As System.Windows.Forms.RadioButton
+    Public WithEvents RadioTimer1 As System.Windows.Forms.RadioButton
+    Friend WithEvents ScoreBoardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TennisScoreBoardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LEDMatrixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckOnlyHours As System.Windows.Forms.CheckBox
+    Friend WithEvents ButSet10 As System.Windows.Forms.Button
+    Friend WithEvents ButSet9 As System.Windows.Forms.Button
+    Friend WithEvents ButSet8 As System.Windows.Forms.Button
+    Friend WithEvents ButSet7 As System.Windows.Forms.Button
+    Friend WithEvents ButSet6 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer10 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer9 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer8 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer7 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer6 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer10 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer9 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer8 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer7 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer6 As System.Windows.Forms.Button
+    Friend WithEvents ComboUP10 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP9 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP8 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP7 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboUP6 As System.Windows.Forms.ComboBox
+    Public WithEvents RadioTimer10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioTimer9 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioTimer8 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioTimer7 As System.Windows.Forms.RadioButton
+    Public WithEvents RadioTimer6 As System.Windows.Forms.RadioButton
+    Friend WithEvents ButSet5 As System.Windows.Forms.Button
+    Friend WithEvents ButChangeTimer5 As System.Windows.Forms.Button
+    Friend WithEvents ButResetTimer5 As System.Windows.Forms.Button
+    Friend WithEvents ComboUP5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents FootballToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GasPricesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BasketballMatrixToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents CheckSingleDisp As System.Windows.Forms.CheckBox
 End Class

@@ -1,0 +1,49 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmPlayers
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ListPlayers = New System.Windows.Forms.ListBox()
+        Me.SuspendLayout()
+        '
+        'ListPlayers
+        '
+        Me.ListPlayers.FormattingEnabled = True
+        Me.ListPlayers.Location = New System.Drawing.Point(12, 12)
+        Me.ListPlayers.Name = "ListPlayers"
+        Me.ListPlayers.Size = New System.Drawing.Size(176, 176)
+        Me.ListPlayers.TabIndex = 0
+        '
+        'FrmPlayers
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(200, 200)
+        Me.Controls.Add(Me.ListPlayers)
+        Me.Name = "FrmPlayers"
+        Me.Text = "Players"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ListPlayers As System.Windows.Forms.ListBox
+End Class
