@@ -16,12 +16,12 @@ stubs/gdi32/libGdi32.so: stubs/gdi32/gdi32.c
 
 test: build
 	rm -rf /tmp/belvilia-tests-home
-	LD_PRELOAD=$(SHIM) xvfb-run -a dotnet test tests --no-build
+	xvfb-run -a env LD_PRELOAD=$(SHIM) dotnet test tests --no-build
 
 # The display stand-in answers on COM1, the program's default port, in the program's folder.
 run: build
 	cd $(OUT) && (mono $(CURDIR)/stubs/display/bin/Debug/net48/Display.exe COM1 & \
 	  if [ -n "$$DISPLAY" ]; then LD_PRELOAD=$(SHIM) mono BelviLia.exe; \
-	  else LD_PRELOAD=$(SHIM) xvfb-run -a mono BelviLia.exe; fi; kill $$!)
+	  else xvfb-run -a env LD_PRELOAD=$(SHIM) mono BelviLia.exe; fi; kill $$!)
 
 .PHONY: build test run
