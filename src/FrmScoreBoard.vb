@@ -393,7 +393,7 @@ Public Class FrmScoreBoard
 
         nValue = CInt(TextScore1.Text)
         nValue = nValue + 3
-        If nValue < 0 Then nValue = 99
+        If nValue >= 100 Then nValue = 0
         TextScore1.Text = Format(nValue, "00")
     End Sub
 
@@ -411,7 +411,7 @@ Public Class FrmScoreBoard
 
         nValue = CInt(TextScore2.Text)
         nValue = nValue + 3
-        If nValue < 0 Then nValue = 99
+        If nValue >= 100 Then nValue = 0
         TextScore2.Text = Format(nValue, "00")
     End Sub
 
