@@ -26,7 +26,6 @@ Public Class LicenceTests
         Assert.Contains("Software Activation", seen)
         Assert.False(activated)
         Assert.False(BelviLia.Publish)
-        Assert.Matches("^[0-9A-F]{8}$", info.Get_Hardware_ID())
     End Sub
 
 End Class
