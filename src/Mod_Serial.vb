@@ -41,14 +41,20 @@ Module Mod_Serial
         End Try
     End Function
 
-    Public Function ShowText(ByVal text As String, ByVal display As Integer) As String
-        Dim LocalText As String = Chr(1) & "U" & Chr(170) & Format(display, "00") & TextCommand & text & Chr(4)
+    ''' <summary>
+    ''' Sends one frame: Chr(1) "U" Chr(170), the two-digit address, the command byte, the data, Chr(4).
+    ''' </summary>
+    Private Function SendFrame(ByVal display As Integer, ByVal command As Char, ByVal data As String) As String
+        Dim LocalText As String = Chr(1) & "U" & Chr(170) & Format(display, "00") & command & data & Chr(4)
         Return SentToDisplay(LocalText, LocalText.Length)
     End Function
 
+    Public Function ShowText(ByVal text As String, ByVal display As Integer) As String
+        Return SendFrame(display, TextCommand, text)
+    End Function
+
     Public Function Buzzer(ByVal time As Integer) As Boolean
-        Dim LocalText As String = Chr(1) & "U" & Chr(170) & Format(Address, "00") & Chr(204) & Format(time, "00") & Chr(4)
-        Return SentToDisplay(LocalText, LocalText.Length).Contains(Format(Address, "00") & "OK!")
+        Return SendFrame(Address, Chr(204), Format(time, "00")).Contains(Format(Address, "00") & "OK!")
     End Function
 
     Public Function TimeToUnix(ByVal time As Date) As Integer
