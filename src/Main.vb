@@ -199,10 +199,13 @@ Public Class Main
         FrmSetTimer.Focus()
     End Sub
 
-    Private Sub TimerValue_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles TimerValue.ItemClicked
+    Private Sub TimerValue_MouseClick(sender As Object, e As MouseEventArgs) Handles TimerValue.MouseClick
         OffsetSetIndex = TimerIndex(TimerValue.SourceControl)
         FrmSetTimer.Show()
         FrmSetTimer.Focus()
+    End Sub
+
+    Private Sub TimersGroup_Enter(sender As Object, e As EventArgs) Handles TimersGroup.Enter
     End Sub
 
     Private Sub RadioTimer_CheckedChanged(sender As Object, e As EventArgs) Handles RadioTimer1.CheckedChanged, RadioTimer2.CheckedChanged, RadioTimer3.CheckedChanged, RadioTimer4.CheckedChanged, RadioTimer5.CheckedChanged, RadioTimer6.CheckedChanged, RadioTimer7.CheckedChanged, RadioTimer8.CheckedChanged, RadioTimer9.CheckedChanged, RadioTimer10.CheckedChanged

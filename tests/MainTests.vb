@@ -59,6 +59,24 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub AClickOnTheRightClickMenuOfATimerSetsThatTimer()
+        Dim main As BelviLia.Main = ShownMain()
+        main.ComboUP6.SelectedIndex = 0
+        Dim send = Sub(target As Control, windowMessage As Integer, position As Integer)
+                       GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {Message.Create(target.Handle, windowMessage, IntPtr.Zero, New IntPtr(position))})
+                   End Sub
+        ' The menu key on timer 6's radio, then a left click on the menu's first item.
+        send(main.RadioTimer6, &H7B, -1)
+        Dim item As Rectangle = main.TimerValue.Items(0).Bounds
+        send(main.TimerValue, &H201, (item.Y + 5) << 16 Or (item.X + 5))
+        send(main.TimerValue, &H202, (item.Y + 5) << 16 Or (item.X + 5))
+        Assert.True(Forms.FrmSetTimer.Visible)
+        Forms.FrmSetTimer.DateTimePicker1.Value = New Date(1971, 1, 1, 0, 6, 0)
+        Forms.FrmSetTimer.Button1.PerformClick()
+        Assert.Equal(New TimeSpan(0, 6, 0), main.TimerTime(6))
+    End Sub
+
+    <Fact>
     Public Sub SetOnARunningUpTimerSevenKeepsItsValue()
         Dim main As BelviLia.Main = ShownMain()
         BelviLia.Offset_timespam(7) = TimeSpan.Zero
