@@ -239,8 +239,9 @@ Public Class FrmScoreBoard
     Sub HomePlayer_Flts_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim nValue As Short
         Dim IndexT As Integer
-        ' The text must parse as a Short. An empty or non-numeric entry throws here, before the
-        ' matrix is updated or anything is saved.
+        ' A cleared box is left alone until a new value is typed. Otherwise the text must parse as a
+        ' Short; a non-numeric entry throws here, before the matrix is updated or anything is saved.
+        If sender.text = "" Then Exit Sub
         nValue = CShort(sender.text)
         ' The index comes from TabIndex, set to the list count at creation, so it runs 0 to 11 and
         ' matches the matrix label arrays.
@@ -262,6 +263,7 @@ Public Class FrmScoreBoard
     Sub GuestPlayer_Flts_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim nValue As Short
         Dim IndexT As Integer
+        If sender.text = "" Then Exit Sub
         nValue = CShort(sender.text)
         IndexT = sender.TabIndex
 
@@ -523,6 +525,7 @@ Public Class FrmScoreBoard
         If ScoreBoardOn Then
             Dim nValue As Integer
 
+            If TextTF1.Text = "" Then Exit Sub
             nValue = CInt(TextTF1.Text)
             If BasketMatrix_on Then
                 FrmBasketMatrix.TFHome_lbl.Text = TextTF1.Text
@@ -543,6 +546,7 @@ Public Class FrmScoreBoard
         If ScoreBoardOn Then
             Dim nValue As Integer
 
+            If TextTF2.Text = "" Then Exit Sub
             nValue = CInt(TextTF2.Text)
             If BasketMatrix_on Then
                 FrmBasketMatrix.TFGuest_lbl.Text = TextTF2.Text
@@ -707,7 +711,6 @@ Public Class FrmScoreBoard
                 ButtonStop_Click(Nothing, Nothing)
             Case Keys.F12
                 ButtonStart_Click(Nothing, Nothing)
-            Case Keys.F11
             Case Keys.F1 And e.Shift
                 ButScore2Plus_Click(Nothing, Nothing)
             Case Keys.F2 And e.Shift

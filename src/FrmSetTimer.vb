@@ -23,6 +23,8 @@ Public Class FrmSetTimer
             Else
                 tempspan = Offset_timespam(1) - tempspan
             End If
+            ' Once the clock has run past its length the time left is zero, as the game clock shows.
+            If tempspan < TimeSpan.Zero Then tempspan = TimeSpan.Zero
         Else
             tempspan = tempspan + Offset_timespam(OffsetSetIndex)
 

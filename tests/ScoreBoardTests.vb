@@ -99,4 +99,30 @@ Public Class ScoreBoardTests
         Assert.Equal("00", board.TextScore2.Text)
     End Sub
 
+    <Fact>
+    Public Sub F11OpensTheGameClockSetterWhichShowsZeroOnceTheClockRanPastItsLength()
+        board.But_Reset.PerformClick()
+        board.ButtonStart.PerformClick()
+        Pump(1200)
+        board.ButtonStop.PerformClick()
+        SaveSetting("BelviLia", "StartUp", "SetTimePicker1", New Date(1971, 1, 1, 0, 0, 30).ToString)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(board, {New KeyEventArgs(Keys.F11)})
+        Assert.True(Forms.FrmSetTimer.Visible)
+        Assert.Equal(TimeSpan.Zero, Forms.FrmSetTimer.DateTimePicker1.Value.TimeOfDay)
+        Forms.FrmSetTimer.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AFoulBoxClearedToTypeANewValueKeepsTheOldOneUntilTheNewOneIsTyped()
+        Dim boxes = {board.HomePlayer_Flts(1), board.GuestPlayer_Flts(1), board.TextTF1, board.TextTF2}
+        Dim keys = {"HomePlayer_Flts1", "GuestPlayer_Flts1", "TextTF1", "TextTF2"}
+        For i = 0 To 3
+            boxes(i).Text = "2"
+            boxes(i).Text = ""
+            Assert.Equal("2", GetSetting("BelviLia", "StartUp", keys(i)))
+            boxes(i).Text = "3"
+            Assert.Equal("3", GetSetting("BelviLia", "StartUp", keys(i)))
+        Next
+    End Sub
+
 End Class
