@@ -21,12 +21,12 @@ Public Class FrmSetTimer
                 tempspan = countdown - tempspan
 
             Else
-                tempspan = Offset_timespam(1) - tempspan
+                tempspan = Offset_timespan(1) - tempspan
             End If
             ' Once the clock has run past its length the time left is zero, as the game clock shows.
             If tempspan < TimeSpan.Zero Then tempspan = TimeSpan.Zero
         Else
-            tempspan = tempspan + Offset_timespam(OffsetSetIndex)
+            tempspan = tempspan + Offset_timespan(OffsetSetIndex)
 
         End If
         ' The date part is fixed; only hours, minutes and seconds carry over, and the Set button
@@ -40,9 +40,9 @@ Public Class FrmSetTimer
 
         Dim thisDate As Date = New Date
         thisDate = DateTimePicker1.Value
-        Offset_timespam(OffsetSetIndex) = thisDate.TimeOfDay
-        Last_timespam(1, 0) = 255
-        Last_timespam(1, 1) = 255
+        Offset_timespan(OffsetSetIndex) = thisDate.TimeOfDay
+        Last_timespan(1, 0) = 255
+        Last_timespan(1, 1) = 255
         ' Saved per timer under keys such as "countdowntime3".
         SaveSetting("BelviLia", "StartUp", "countdowntime" & OffsetSetIndex, thisDate.TimeOfDay.ToString)
         Select Case OffsetSetIndex

@@ -49,10 +49,10 @@ Public Class Main
     ''' </summary>
     Friend Function TimerTime(ByVal n As Integer) As TimeSpan
         If TimerControl("ComboUP", n).Text = "DOWN" Then
-            If Watch(n).Elapsed >= Offset_timespam(n) Then Return TimeSpan.Zero
-            Return Offset_timespam(n) - Watch(n).Elapsed
+            If Watch(n).Elapsed >= Offset_timespan(n) Then Return TimeSpan.Zero
+            Return Offset_timespan(n) - Watch(n).Elapsed
         End If
-        Return Offset_timespam(n) + Watch(n).Elapsed
+        Return Offset_timespan(n) + Watch(n).Elapsed
     End Function
 
     Friend Function TimerText(ByVal n As Integer) As String
@@ -75,7 +75,7 @@ Public Class Main
         Me.KeyPreview = True
         For n = 1 To 10
             CType(TimerControl("ComboUP", n), ComboBox).SelectedIndex = 0
-            Offset_timespam(n) = TimeSpan.Parse(GetSetting("BelviLia", "StartUp", "countdowntime" & n, "00:00:00"))
+            Offset_timespan(n) = TimeSpan.Parse(GetSetting("BelviLia", "StartUp", "countdowntime" & n, "00:00:00"))
         Next
         CheckOnlyHours.Checked = CBool(GetSetting("BelviLia", "StartUp", "CheckOnlyHours", CStr(False)))
         CheckLoop.Checked = CBool(GetSetting("BelviLia", "StartUp", "CheckLoop", CStr(False)))
@@ -90,7 +90,7 @@ Public Class Main
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         For n = 1 To 10
-            If Watch(n).IsRunning AndAlso TimerControl("ComboUP", n).Text = "DOWN" AndAlso Watch(n).Elapsed >= Offset_timespam(n) Then
+            If Watch(n).IsRunning AndAlso TimerControl("ComboUP", n).Text = "DOWN" AndAlso Watch(n).Elapsed >= Offset_timespan(n) Then
                 If CheckLoop.Checked Then
                     Watch(n).Restart()
                 Else
@@ -103,7 +103,7 @@ Public Class Main
         If ScoreBoardOn Then
             Dim game As TimeSpan
             If FrmSettings.RadioDown.Checked Then
-                game = If(offset_On, Offset_timespam(1), countdown) - Stopwatch1.Elapsed
+                game = If(offset_On, Offset_timespan(1), countdown) - Stopwatch1.Elapsed
                 If game <= TimeSpan.Zero Then
                     game = TimeSpan.Zero
                     If Stopwatch1.IsRunning Then
@@ -116,7 +116,7 @@ Public Class Main
                     End If
                 End If
             Else
-                game = Offset_timespam(1) + Stopwatch1.Elapsed
+                game = Offset_timespan(1) + Stopwatch1.Elapsed
             End If
             FrmScoreBoard.Timer_TextBox_A.Text = String.Format("{0:00}:{1:00}", Int(game.TotalMinutes), game.Seconds)
 
@@ -148,8 +148,8 @@ Public Class Main
             Dim Fields() As String = Timer_TextBox_A.Text.Split(":"c)
             Dim Changed As Boolean = False
             For i = 0 To Fields.Length - 1
-                If Last_timespam(1, i) <> Val(Fields(i)) Then
-                    Last_timespam(1, i) = Val(Fields(i))
+                If Last_timespan(1, i) <> Val(Fields(i)) Then
+                    Last_timespan(1, i) = Val(Fields(i))
                     Changed = True
                 End If
             Next
@@ -222,7 +222,7 @@ Public Class Main
 
     Private Sub CheckOnlyHours_CheckedChanged(sender As Object, e As EventArgs) Handles CheckOnlyHours.CheckedChanged
         SaveSetting("BelviLia", "StartUp", "CheckOnlyHours", CStr(CheckOnlyHours.Checked))
-        Last_timespam(1, 0) = 255
+        Last_timespan(1, 0) = 255
         Timer_TextBox_A.Text = TimerText(SelectedTimer)
     End Sub
 

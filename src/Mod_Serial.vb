@@ -11,9 +11,9 @@ Module Mod_Serial
     Public countdown As TimeSpan
     Public attack_countdown As TimeSpan
     ' One per timer, 1 to 10.
-    Public Offset_timespam(10) As TimeSpan
+    Public Offset_timespan(10) As TimeSpan
     ' What a display (1 to 3) was last sent: hours, minutes and seconds. 255 forces a resend.
-    Public Last_timespam(3, 2) As Integer
+    Public Last_timespan(3, 2) As Integer
     Public Buzzer_ready As Boolean = True
     Public AddFault As Boolean
     Public AddPoints As Integer

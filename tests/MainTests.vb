@@ -3,7 +3,7 @@ Public Class MainTests
     <Fact>
     Public Sub AnUpTimerCountsUpFromItsOffsetAndItsButtonStopsIt()
         Dim main As BelviLia.Main = ShownMain()
-        BelviLia.Offset_timespam(3) = New TimeSpan(1, 0, 0)
+        BelviLia.Offset_timespan(3) = New TimeSpan(1, 0, 0)
         main.ComboUP3.SelectedIndex = 0
         main.RadioTimer3.Checked = True
         main.ButChangeTimer3.PerformClick()
@@ -38,7 +38,7 @@ Public Class MainTests
     <Fact>
     Public Sub ADownTimerStopsAtZeroAndWithLoopCountdownStartsAgainFromItsValue()
         Dim main As BelviLia.Main = ShownMain()
-        BelviLia.Offset_timespam(6) = TimeSpan.FromSeconds(1)
+        BelviLia.Offset_timespan(6) = TimeSpan.FromSeconds(1)
         main.ComboUP6.SelectedIndex = 1
         main.RadioTimer6.Checked = True
         main.CheckLoop.Checked = False
@@ -79,7 +79,7 @@ Public Class MainTests
     <Fact>
     Public Sub SetOnARunningUpTimerSevenKeepsItsValue()
         Dim main As BelviLia.Main = ShownMain()
-        BelviLia.Offset_timespam(7) = TimeSpan.Zero
+        BelviLia.Offset_timespan(7) = TimeSpan.Zero
         main.ComboUP7.SelectedIndex = 0
         main.ButChangeTimer7.PerformClick()
         Pump(1200)
@@ -92,7 +92,7 @@ Public Class MainTests
     <Fact>
     Public Sub RecordAddsTheShownValueAndClearListEmptiesTheList()
         Dim main As BelviLia.Main = ShownMain()
-        BelviLia.Offset_timespam(5) = New TimeSpan(0, 12, 34)
+        BelviLia.Offset_timespan(5) = New TimeSpan(0, 12, 34)
         main.ComboUP5.SelectedIndex = 0
         main.RadioTimer5.Checked = True
         main.ButtRecordTime.PerformClick()
@@ -110,7 +110,7 @@ Public Class MainTests
             main.ButShow.PerformClick()
             Assert.True(display.Shown("01 shows GOAL"))
 
-            BelviLia.Offset_timespam(8) = New TimeSpan(2, 3, 0)
+            BelviLia.Offset_timespan(8) = New TimeSpan(2, 3, 0)
             main.ComboUP8.SelectedIndex = 0
             main.RadioTimer8.Checked = True
             Assert.True(display.Shown("01 shows 02:03:00"))

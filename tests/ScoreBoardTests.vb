@@ -37,7 +37,7 @@ Public Class ScoreBoardTests
             BelviLia.Publish = True
             board.But_Reset.PerformClick()
             BelviLia.offset_On = True
-            BelviLia.Offset_timespam(1) = TimeSpan.FromSeconds(1)
+            BelviLia.Offset_timespan(1) = TimeSpan.FromSeconds(1)
             board.ButtonStart.PerformClick()
             Assert.True(display.Shown("01 buzzer 10"))
             Pump(500)

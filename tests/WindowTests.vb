@@ -35,7 +35,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub FootballScoresPeriodAndTimerOneReachTheDisplay()
-        BelviLia.Offset_timespam(1) = New TimeSpan(0, 45, 0)
+        BelviLia.Offset_timespan(1) = New TimeSpan(0, 45, 0)
         main.Stopwatch1.Reset()
         main.ComboUP1.SelectedIndex = 0
         main.FootballToolStripMenuItem.PerformClick()
