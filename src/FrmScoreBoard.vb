@@ -615,7 +615,7 @@ Public Class FrmScoreBoard
         LocalText = Chr(1) & "U" & Chr(170) & Format(Address, "00") & Chr(204) & Format(BuzzerTime, "00") & Chr(4)
         ' Success means the reply contains the two-digit address followed by "OK!", for example
         ' "01OK!". This colour replaces the one set from Buzzer above.
-        If SentToDisplay(LocalText, 9).Contains(Format(Address, "00") & "OK!") Then
+        If SendToDisplay(LocalText, 9).Contains(Format(Address, "00") & "OK!") Then
             BuzzerBut.ForeColor = Color.Green
         Else
             BuzzerBut.ForeColor = Color.Red

@@ -30,7 +30,7 @@ Module Mod_Serial
     ''' <summary>
     ''' Writes the first n characters of a frame and returns what the display answered, or "".
     ''' </summary>
-    Public Function SentToDisplay(ByVal text As String, ByVal n As Integer) As String
+    Public Function SendToDisplay(ByVal text As String, ByVal n As Integer) As String
         If Not Publish Or Not SerialPort1.IsOpen Then Return ""
         Try
             SerialPort1.DiscardInBuffer()
@@ -46,7 +46,7 @@ Module Mod_Serial
     ''' </summary>
     Private Function SendFrame(ByVal display As Integer, ByVal command As Char, ByVal data As String) As String
         Dim LocalText As String = Chr(1) & "U" & Chr(170) & Format(display, "00") & command & data & Chr(4)
-        Return SentToDisplay(LocalText, LocalText.Length)
+        Return SendToDisplay(LocalText, LocalText.Length)
     End Function
 
     Public Function ShowText(ByVal text As String, ByVal display As Integer) As String

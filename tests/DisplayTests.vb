@@ -25,7 +25,7 @@ Public Class DisplayTests
     End Sub
 
     <Fact>
-    Public Sub WithNoDisplayOnThePortSentToDisplayGivesNothingAtOnce()
+    Public Sub WithNoDisplayOnThePortSendToDisplayGivesNothingAtOnce()
         Using display As New DisplayStandIn
             BelviLia.Publish = True
             display.Kill()
