@@ -9,8 +9,7 @@ Public Class FrmSetTimer
         DateTimePicker1.Format = DateTimePickerFormat.Custom
         Me.Location = New Point((Main.Location.X) + 50, Main.Location.Y)
 
-        Dim tempspan As TimeSpan
-        tempspan = Main.Watch(OffsetSetIndex).Elapsed
+        Dim tempspan As TimeSpan = Main.Watch(OffsetSetIndex).Elapsed
         If ScoreBoardOn And FrmSettings.RadioDown.Checked Then
             If Not (offset_On) Then
                 ' Only the minutes of the saved start time are used, so the default 00:20:00 gives
@@ -38,8 +37,7 @@ Public Class FrmSetTimer
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
-        Dim thisDate As Date = New Date
-        thisDate = DateTimePicker1.Value
+        Dim thisDate As Date = DateTimePicker1.Value
         Offset_timespan(OffsetSetIndex) = thisDate.TimeOfDay
         Last_timespan(1, 0) = 255
         Last_timespan(1, 1) = 255
