@@ -36,12 +36,12 @@ Public Class FrmScoreBoard
         Dim x As Short
         Dim y As Short
         Dim Matrix_Font As Font
-        Dim Polygon As Short
+        Dim FontSize As Short
         Dim BoxHeight As Short
 
         x = 20
         y = 4
-        Polygon = 10
+        FontSize = 10
         BoxHeight = 60
 
         ' GetSetting returns a string; "True" or "False" is converted to Boolean here. The shot
@@ -81,9 +81,7 @@ Public Class FrmScoreBoard
         '***Players declarations***
         Dim initList As List(Of String)
         Dim i As Integer
-        Dim c As String
         Dim tempLabel As Label
-        Dim tempString As String
         Dim tempTextBox As TextBox
         Dim tempInt As Short
 
@@ -93,12 +91,11 @@ Public Class FrmScoreBoard
             initList.Add("HomePlayer " & i)
         Next
 
-        For Each [string] In initList
+        For Each player In initList
             tempLabel = New Label()
             Matrix_Font = tempLabel.Font
             tempLabel.Name = "HomePlayer_lbl" & HomePlayer_lbl.Count
-            tempString = GetSetting("BelviLia", "StartUp", "HomePlayer_lbl_" & HomePlayer_lbl.Count + 1, "PLAYER " & CStr(HomePlayer_lbl.Count + 1))
-            tempLabel.Text = tempString
+            tempLabel.Text = GetSetting("BelviLia", "StartUp", "HomePlayer_lbl_" & HomePlayer_lbl.Count + 1, "PLAYER " & CStr(HomePlayer_lbl.Count + 1))
             Controls.Add(tempLabel)
 
             ' With BoxHeight 60, labels are 90 by 23 pixels. Rows start at y = 200 (x * 10) and
@@ -109,7 +106,7 @@ Public Class FrmScoreBoard
             ' index.
             tempLabel.TabIndex = HomePlayer_lbl.Count
             tempLabel.BackColor = Color.WhiteSmoke
-            tempLabel.Font = New Font(Matrix_Font.Name, Polygon, FontStyle.Regular)
+            tempLabel.Font = New Font(Matrix_Font.Name, FontSize, FontStyle.Regular)
             tempLabel.TextAlign = ContentAlignment.TopCenter
             tempLabel.TextAlign = ContentAlignment.MiddleCenter
             tempLabel.ForeColor = Color.DarkBlue
@@ -121,7 +118,7 @@ Public Class FrmScoreBoard
         For i = 1 To 12
             initList.Add("HomePlayerTxt " & i)
         Next
-        For Each [string] In initList
+        For Each player In initList
             tempTextBox = New TextBox()
             Matrix_Font = tempTextBox.Font
             tempTextBox.Name = "HomePlayer_Txt" & HomePlayer_Flts.Count
@@ -157,7 +154,7 @@ Public Class FrmScoreBoard
         For i = 1 To 12
             initList.Add("GuestPlayer " & i)
         Next
-        For Each [string] In initList
+        For Each player In initList
             tempLabel = New Label()
             Matrix_Font = tempLabel.Font
             tempLabel.Name = "GuestPlayer_lbl" & GuestPlayer_lbl.Count
@@ -170,7 +167,7 @@ Public Class FrmScoreBoard
             tempLabel.Location = New Point(Me.Size.Width - tempLabel.Size.Width - x, (x * 10) + GuestPlayer_lbl.Count * (tempLabel.Size.Height + y))
             tempLabel.TabIndex = GuestPlayer_lbl.Count
             tempLabel.BackColor = Color.WhiteSmoke
-            tempLabel.Font = New Font(Matrix_Font.Name, Polygon, FontStyle.Regular)
+            tempLabel.Font = New Font(Matrix_Font.Name, FontSize, FontStyle.Regular)
             tempLabel.TextAlign = ContentAlignment.TopCenter
             tempLabel.TextAlign = ContentAlignment.MiddleCenter
             tempLabel.ForeColor = Color.DarkBlue
@@ -182,7 +179,7 @@ Public Class FrmScoreBoard
         For i = 1 To 12
             initList.Add("GuestPlayerTxt " & i)
         Next
-        For Each idx In initList
+        For Each player In initList
             tempTextBox = New TextBox()
             Matrix_Font = tempTextBox.Font
             tempTextBox.Name = "GuestPlayer_Txt" & GuestPlayer_Flts.Count
