@@ -51,11 +51,7 @@ Friend Module Helpers
     ''' Lets the window's timers run for a while.
     ''' </summary>
     Friend Sub Pump(ByVal milliseconds As Integer)
-        Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
-        While Date.Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        End While
+        PumpUntil(Function() False, milliseconds)
     End Sub
 
     Friend Function PumpUntil(ByVal condition As Func(Of Boolean), Optional ByVal milliseconds As Integer = 3000) As Boolean
